@@ -10,17 +10,11 @@ Namespace ASP
     <CompilerGlobalScope()>
     Public Class passwords_shared_spelloutpassword_aspx
         Inherits Global.passwords_shared_spelloutpassword
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __fileDependencies As Object
         Private Shared __PageInspector_SetTraceDataMethod As MethodInfo = __PageInspector_LoadHelper("SetTraceData")
-
-        Protected WithEvents form1 As HtmlForm
-        Protected WithEvents litHead As Literal
-        Protected WithEvents Image1 As System.Web.UI.WebControls.Image
-        Protected WithEvents PasswordLabel As HtmlGenericControl
-        Protected WithEvents SpeltOutLabel As Label
-        Protected WithEvents CloseButton As LinkButton
 
         <DebuggerNonUserCode()>
         Public Sub New()
