@@ -3,14 +3,14 @@ Public Class DialogTests
     Private Shared ReadOnly Site As Site = Site.Start()
     Private Const DialogPage As String = "passwords/shared/spelloutpassword.aspx"
 
-    ''' <summary>The calling page puts the password and its spelt-out form in the session; returns the session cookie.</summary>
-    Private Shared Function OpenFromCallingPage() As String
-        Return Site.Post("examples/callingpage.aspx", "password=" & HttpUtility.UrlEncode("<b>&""") & "&speltOut=less-than+b+ampersand+quote", Nothing)(1)
+    ''' <summary>The calling page puts the password and its spelt-out form in the session; returns the session cookie it set.</summary>
+    Private Shared Function OpenFromCallingPage(ByVal password As String, ByVal speltOut As String, ByVal cookie As String) As String
+        Return Site.Post("examples/callingpage.aspx", "password=" & HttpUtility.UrlEncode(password) & "&speltOut=" & HttpUtility.UrlEncode(speltOut), cookie)(1)
     End Function
 
     <Fact>
     Public Sub ShowsThePasswordAndItsSpeltOutFormOnce()
-        Dim cookie As String = OpenFromCallingPage()
+        Dim cookie As String = OpenFromCallingPage("<b>&""", "less-than b ampersand quote", Nothing)
         Dim shown As String() = Site.Get(DialogPage, cookie)
         Assert.Equal("200", shown(0))
         Assert.Contains("<div id=""PasswordLabel"">&lt;b&gt;&amp;&quot;</div>", shown(2))
@@ -32,7 +32,7 @@ Public Class DialogTests
         For Each field As Match In Regex.Matches(empty, "<input type=""hidden"" name=""(__VIEWSTATE|__EVENTVALIDATION)"" id=""\w+"" value=""([^""]*)""")
             form &= "&" & field.Groups(1).Value & "=" & HttpUtility.UrlEncode(field.Groups(2).Value)
         Next
-        Site.Post("examples/callingpage.aspx", "password=secret&speltOut=s+e+c+r+e+t", cookie)
+        OpenFromCallingPage("secret", "s e c r e t", cookie)
 
         Assert.Equal("200", Site.Post(DialogPage, form, cookie)(0))
         Assert.Contains("<div id=""PasswordLabel"">secret</div>", Site.Get(DialogPage, cookie)(2))

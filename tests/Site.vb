@@ -89,11 +89,7 @@ Public Class Site
         End Sub
 
         Public Overrides Sub SendKnownResponseHeader(ByVal index As Integer, ByVal value As String)
-            If index = HeaderSetCookie Then SendUnknownResponseHeader("Set-Cookie", value)
-        End Sub
-
-        Public Overrides Sub SendUnknownResponseHeader(ByVal name As String, ByVal value As String)
-            If name = "Set-Cookie" Then SetCookie = value.Split(";"c)(0)
+            If index = HeaderSetCookie Then SetCookie = value.Split(";"c)(0)
         End Sub
     End Class
 
